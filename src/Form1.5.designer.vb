@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SultanIVMustafaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SultanIIMahmudToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SultanAbdülmecidToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SultanAbdülazizToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SultanVMuradToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SultanIIAbdülhamidToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SultanVMehmedReşadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SultanVIMehmedVahdeddinToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BüyükTürkŞahsiyetleriToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ÇToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents harf1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents harf2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ÖToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ŞToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ÜToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents YToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AbdülhakHamitTarhanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AbdülkadirMerâgiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AhmetAğaoğluToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AhmetCevdetPaşaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AhmetHamdiTanpınarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AhmetMithatEfendiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AhmetVefikPaşaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AhmetYeseviToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AkşemseddinToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ÂlemgirŞahToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AliKuşçuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AliŞirNevaiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class
