@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Every page and picture path in this class is absolute under C:\WINDOWS\system32\Dbs. The
         ' content must be installed there with exactly these folder and file names, including the
         ' Turkish letters, and moving it means editing each path. On 64-bit Windows, a 32-bit
