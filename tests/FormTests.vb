@@ -1,3 +1,4 @@
+Imports System.Drawing
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports Microsoft.VisualBasic.ApplicationServices
@@ -26,6 +27,18 @@ Public Class FormTests
             Assert.Equal(16, form.Controls.OfType(Of PictureBox)().Count(Function(p) p.Name <> "PictureBox1"))
             Tick(form)
             Assert.EndsWith("Arka Planlar\2.jpg", form.PictureBox1.ImageLocation)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SlideshowLoadsEachBackgroundInTurnAndStartsAgain()
+        Using form = ShowMainForm()
+            form.PictureBox1.WaitOnLoad = True
+            For Each number In Enumerable.Range(2, 19).Concat({1})
+                Tick(form)
+                Assert.EndsWith("Arka Planlar\" & number & ".jpg", form.PictureBox1.ImageLocation)
+                Assert.Equal(New Size(1018, 202), form.PictureBox1.Image.Size)
+            Next
         End Using
     End Sub
 End Class
