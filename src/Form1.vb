@@ -3,6 +3,18 @@ Imports System.Drawing.Drawing2D
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    'Form overrides dispose to clean up the component list, Timer1 among them.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 

@@ -32,7 +32,8 @@ Public Class FormTests
 
     <Fact>
     Public Sub SlideshowLoadsEachBackgroundInTurnAndStartsAgain()
-        Using form = ShowMainForm()
+        Dim form = ShowMainForm()
+        Using form
             form.PictureBox1.WaitOnLoad = True
             For Each number In Enumerable.Range(2, 19).Concat({1})
                 Tick(form)
@@ -40,5 +41,7 @@ Public Class FormTests
                 Assert.Equal(New Size(1018, 202), form.PictureBox1.Image.Size)
             Next
         End Using
+        ' Disposing the window disposes Timer1 with it, so the slideshow stops.
+        Assert.False(form.Timer1.Enabled)
     End Sub
 End Class
