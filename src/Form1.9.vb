@@ -452,9 +452,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Çaka Bey is reached only from this second set of admiral items. The first set has no handler
-    ''' for it. Conversely, Piyale Paşa, Salih Reis, Seydi Ali Reis and Umur Bey have handlers only
-    ''' in the first set, so the two lists are not interchangeable.
+    ''' Of the two Çaka Bey items, only this second-set one has its handler here; the first set's
+    ''' sits in Form1.7.vb. Likewise the second set's Pîr-î Reis, Piyale Paşa, Salih Reis, Seydi Ali
+    ''' Reis, Turgut Reis and Umur Bey handlers sit in Form1.10.vb, so both sets open the same pages.
     ''' </summary>
     Private Sub ÇakaBeyToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÇakaBeyToolStripMenuItem1.Click
         WebBrowser1.Navigate("C:\WINDOWS\system32\Dbs\Büyük Türk Şahsiyetleri\Çaka Bey.htm")
