@@ -7,8 +7,9 @@ Partial Public Class Form1
         ' Turkish letters, and moving it means editing each path. On 64-bit Windows, a 32-bit
         ' process that opens system32 is redirected to SysWOW64.
         WebBrowser1.Navigate("C:\WINDOWS\system32\Dbs\İstiklal Marşı.htm")
-        ' If this runs before the first tick, x = 1 makes that tick show 2.jpg, not 1.jpg.
-        x = 1
+        ' If this runs before the first tick, backgroundNumber = 1 makes that tick show 2.jpg, not
+        ' 1.jpg.
+        backgroundNumber = 1
     End Sub
 
     ''' <summary>
@@ -20,81 +21,82 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Cycles the background through twenty pictures, one per tick, named 1.jpg to 20.jpg. With x
-    ''' starting at 0, ticks 1 to 20 show pictures 1 to 20 and tick 21 shows 1.jpg again. The
-    ''' interval set on Timer1 alone decides how long each picture stays.
+    ''' Cycles the background through twenty pictures, one per tick, named 1.jpg to 20.jpg. With
+    ''' backgroundNumber starting at 0, ticks 1 to 20 show pictures 1 to 20 and tick 21 shows 1.jpg
+    ''' again. The interval set on Timer1 alone decides how long each picture stays.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' The increment comes before the tests, so between ticks x holds the number of the picture
-        ' shown last and each tick moves to the next one. With the increment below the tests and x
-        ' starting at 0, the first tick would match no branch and show no picture.
-        x = x + 1
+        ' The increment comes before the tests, so between ticks backgroundNumber holds the number of
+        ' the picture shown last and each tick moves to the next one. With the increment below the
+        ' tests and backgroundNumber starting at 0, the first tick would match no branch and show no
+        ' picture.
+        backgroundNumber = backgroundNumber + 1
         ' Only one branch can match per tick. A value outside 1 to 20 matches none and leaves the
         ' current picture in place; a value above 20 is never brought back by the reset on the
         ' branch for 20.
-        If x = 1 Then
+        If backgroundNumber = 1 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\1.jpg"
         End If
-        If x = 2 Then
+        If backgroundNumber = 2 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\2.jpg"
         End If
-        If x = 3 Then
+        If backgroundNumber = 3 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\3.jpg"
         End If
-        If x = 4 Then
+        If backgroundNumber = 4 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\4.jpg"
         End If
-        If x = 5 Then
+        If backgroundNumber = 5 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\5.jpg"
         End If
-        If x = 6 Then
+        If backgroundNumber = 6 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\6.jpg"
         End If
-        If x = 7 Then
+        If backgroundNumber = 7 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\7.jpg"
         End If
-        If x = 8 Then
+        If backgroundNumber = 8 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\8.jpg"
         End If
-        If x = 9 Then
+        If backgroundNumber = 9 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\9.jpg"
         End If
-        If x = 10 Then
+        If backgroundNumber = 10 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\10.jpg"
         End If
-        If x = 11 Then
+        If backgroundNumber = 11 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\11.jpg"
         End If
-        If x = 12 Then
+        If backgroundNumber = 12 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\12.jpg"
         End If
-        If x = 13 Then
+        If backgroundNumber = 13 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\13.jpg"
         End If
-        If x = 14 Then
+        If backgroundNumber = 14 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\14.jpg"
         End If
-        If x = 15 Then
+        If backgroundNumber = 15 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\15.jpg"
         End If
-        If x = 16 Then
+        If backgroundNumber = 16 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\16.jpg"
         End If
-        If x = 17 Then
+        If backgroundNumber = 17 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\17.jpg"
         End If
-        If x = 18 Then
+        If backgroundNumber = 18 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\18.jpg"
         End If
-        If x = 19 Then
+        If backgroundNumber = 19 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\19.jpg"
         End If
-        If x = 20 Then
+        If backgroundNumber = 20 Then
             PictureBox1.ImageLocation = "C:\WINDOWS\system32\Dbs\Görseller\Arka Planlar\20.jpg"
             ' The reset comes after 20.jpg is shown, so the next tick's increment gives 1 and
             ' shows 1.jpg. The limit 20 must equal the highest picture number; adding 21.jpg needs
             ' a branch for it, with this reset moved into that branch.
-            x = 0
+            backgroundNumber = 0
         End If
     End Sub
 

@@ -66,7 +66,7 @@ Partial Public Class Form1
     ''' settings, Integer arithmetic that goes past 2,147,483,647 raises OverflowException instead
     ''' of wrapping around.
     ''' </summary>
-    Dim x As Integer
+    Dim backgroundNumber As Integer
 
 #End Region
 
