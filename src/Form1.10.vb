@@ -2,14 +2,10 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Each handler is bound to its menu item only through the Handles clause, so renaming a menu
-    ''' item field means updating the matching Handles clause too. Every handler sends the browser
-    ''' to a fixed absolute path. The same path string must match the file on disk exactly,
-    ''' including spaces, accents and punctuation.
+    ''' Every handler sends the browser to a fixed absolute path. The path string must match the file
+    ''' on disk exactly, including spaces, accents and punctuation.
     ''' </summary>
     Private Sub PîrîReisToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PîrîReisToolStripMenuItem.Click
-        ' Navigate starts loading in the background and returns at once. If a second menu item is
-        ' clicked before the page finishes, the new navigation replaces the pending one.
         WebBrowser1.Navigate("C:\WINDOWS\system32\Dbs\Büyük Türk Şahsiyetleri\Pîr-î Reis.htm")
 
     End Sub
@@ -39,8 +35,6 @@ Partial Public Class Form1
 
     End Sub
     Private Sub AnadoluBeyliklerindeDenizcilikVeİlkTürkDonanmasıToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnadoluBeyliklerindeDenizcilikVeİlkTürkDonanmasıToolStripMenuItem.Click
-        ' The apostrophe sits inside a double-quoted string, so Visual Basic does not treat it as
-        ' the start of a comment. The same holds for every path with an apostrophe.
         WebBrowser1.Navigate("C:\WINDOWS\system32\Dbs\Türklerde Kültür-Medeniyet\Türklerde Denizcilik\Anadolu Beylikleri'nde Denizcilik ve İlk Türk Donanması.htm")
     End Sub
 
@@ -143,7 +137,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub İngiltereninSOSÇağrısınaDonanmayıHümâyûnlaCevapToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles İngiltereninSOSÇağrısınaDonanmayıHümâyûnlaCevapToolStripMenuItem.Click
-        ' The dots in "S.O.S." are part of the file name. Only the final ".htm" is the extension.
         WebBrowser1.Navigate("C:\WINDOWS\system32\Dbs\Türklerde Kültür-Medeniyet\Türklerde Denizcilik\Türk Denizcilik Tarihinden Yaşanmış Olaylar\İngiltere'nin S.O.S. Çağrısına Donanma-yı Hümâyûn'la Cevap.htm")
 
     End Sub

@@ -1,14 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' The Sub name plays no part in the binding. Only the Handles clause ties this code to the
-    ''' menu item, and that clause must name a WithEvents field of the form, so renaming the item
-    ''' means updating the clause too.
-    ''' </summary>
     Private Sub AhmetVefikPaşaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AhmetVefikPaşaToolStripMenuItem.Click
-        ' Navigate returns before the page has loaded. Code that needs the loaded document must
-        ' wait for the DocumentCompleted event instead of running straight after this call.
         WebBrowser1.Navigate("C:\WINDOWS\system32\Dbs\Büyük Türk Şahsiyetleri\Ahmet Vefik Paşa.htm")
     End Sub
 
@@ -424,8 +417,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub NefiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NefiToolStripMenuItem.Click
-        ' The apostrophe sits inside a string literal, so Visual Basic does not treat it as the
-        ' start of a comment. The file opened is Nef'i.htm.
         WebBrowser1.Navigate("C:\WINDOWS\system32\Dbs\Büyük Türk Şahsiyetleri\Nef'i.htm")
     End Sub
 

@@ -7,12 +7,10 @@ Partial Public Class Form1
     ''' string.
     ''' </summary>
     Private Sub TanburiCemilBeyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TanburiCemilBeyToolStripMenuItem.Click
-        ' Navigate only starts the load and returns at once; the page arrives later. A second
-        ' click before it finishes starts a new navigation, and only the later article is left in
-        ' the pane. The drive letter and Windows folder are written out literally, so an article
-        ' opens only where this exact path exists. If the process runs as 32-bit on 64-bit
-        ' Windows, Windows redirects system32 for that process. The Dbs tree must then exist in
-        ' the folder that this process actually sees.
+        ' The drive letter and Windows folder are written out literally, so an article opens only
+        ' where this exact path exists. If the process runs as 32-bit on 64-bit Windows, Windows
+        ' redirects system32 for that process. The Dbs tree must then exist in the folder that this
+        ' process actually sees.
         WebBrowser1.Navigate("C:\WINDOWS\system32\Dbs\Büyük Türk Şahsiyetleri\Tanburi Cemil Bey.htm")
     End Sub
 

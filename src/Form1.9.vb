@@ -2,10 +2,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Each handler does nothing but navigate, and ignores sender and e. The menu item named in its
-    ''' Handles clause must be a WithEvents field of this class for the clause to bind. Nothing here
-    ''' checks that the file exists before navigating, so a missing article shows up only in the
-    ''' browser pane.
+    ''' Nothing here checks that the file exists before navigating, so a missing article shows up
+    ''' only in the browser pane.
     ''' </summary>
     Private Sub İstanbulunFethiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles İstanbulunFethiToolStripMenuItem.Click
         ' Every handler passes an absolute path on drive C under the WINDOWS\system32\Dbs folder.
@@ -141,8 +139,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SultanIMuradınDuasıToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SultanIMuradınDuasıToolStripMenuItem.Click
-        ' The file name contains a dot inside "I.Murad". Only the final ".htm" is the extension,
-        ' so the literal must keep the inner dot as written.
         WebBrowser1.Navigate("C:\WINDOWS\system32\Dbs\Özel İncelemeler\Türk Tarihinden Yaşanmış Olaylar\Sultan I.Murad'ın Duası.htm")
     End Sub
 

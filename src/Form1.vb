@@ -29,11 +29,6 @@ Partial Public Class Form1
     Friend WithEvents TürkGibiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KanunininMektubuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SanaEmrediyorumToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' ToolStripMenuItem1 differs from the type name ToolStripMenuItem only by its suffix. Inside
-    ''' Form1, a bare ToolStripMenuItem1 always means this field, so code that needs the type should
-    ''' spell out System.Windows.Forms.ToolStripMenuItem.
-    ''' </summary>
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OsmanGâzininMirasıToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BizSeniUyanıkBilirdikToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -60,12 +55,6 @@ Partial Public Class Form1
     Friend WithEvents AltınElbiseliAdamToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 #Region "Efekt"
-    ''' <summary>
-    ''' A Dim at class level declares a Private field, so only code inside Form1 can read or change
-    ''' it. Each Form1 instance has its own copy, and it starts at 0. With the default project
-    ''' settings, Integer arithmetic that goes past 2,147,483,647 raises OverflowException instead
-    ''' of wrapping around.
-    ''' </summary>
     Dim backgroundNumber As Integer
 
 #End Region
